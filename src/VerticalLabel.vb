@@ -63,7 +63,7 @@ Public Class VerticalLabel
     <Category("Verticallabel"), Description("Text is displayed vertiaclly in container")> _
     Public Overrides Property Text() As String
         Get
-            Return Me.labelText
+            Return If(Me.labelText, String.Empty)
         End Get
         Set(ByVal Value As String)
             ' Text lives in labelText, not the base Text, so each set must repaint.
