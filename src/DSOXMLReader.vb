@@ -239,8 +239,8 @@ Public Class DSOXMLReader
             'calculate the muliplier
             multiplier = 0
             Select Case Letter.Trim.ToUpper
-                Case "UV" : multiplier = 0
-                Case "MV" : multiplier = 100
+                Case "UV" : multiplier = 0.001
+                Case "MV" : multiplier = 1
                 Case "V" : multiplier = 1000
             End Select
 
@@ -255,9 +255,8 @@ Public Class DSOXMLReader
     Private Sub DrawFFT()
         Dim color_index As Integer
         Dim thiscolor As System.Drawing.Color
-        ' A VB array bound is the last index, so this holds sampleCount + 1 values. The final one
-        ' stays 0 and is passed to Transform along with the samples.
-        Dim buffer(moCapturedData.sampleCount) As Double
+        ' A VB array bound is the last index, so this holds sampleCount values.
+        Dim buffer(moCapturedData.sampleCount - 1) As Double
         Dim i As Integer
 
         'copy over the data to the buffer for FFT

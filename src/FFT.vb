@@ -40,9 +40,10 @@ Public Class FFT
         Dim c, s, t1, t2 As Double
 
         ' Calc the FFT....
-        n = x.Length - 3
-        ' nu is log2 of n rounded down, so n = 1024 gives nu = 10.
-        nu = CInt(Math.Truncate(Math.Log(CDbl(n)) / Math.Log(2.0)))
+        ' nu is log2 of the sample count rounded down, and n the largest power of two that
+        ' fits, so 4096 samples give nu = 12 and n = 4096.
+        nu = CInt(Math.Truncate(Math.Log(CDbl(x.Length)) / Math.Log(2.0)))
+        n = 1 << nu
 
         Dim xReal(n - 1) As Double
         Dim xImag(n - 1) As Double
