@@ -434,13 +434,13 @@ Public Class DSOXMLReader
     End Sub
 
     Private Sub cmdFindMin_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdFindMin.Click
-        StartPoint.Value = moCapturedData.MinIndex
+        StartPoint.Value = Math.Min(moCapturedData.MinIndex, StartPoint.Maximum)
         DrawGrid()
         DrawTrace()
     End Sub
 
     Private Sub cmdFindMax_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdFindMax.Click
-        StartPoint.Value = moCapturedData.MaxIndex
+        StartPoint.Value = Math.Min(moCapturedData.MaxIndex, StartPoint.Maximum)
         DrawGrid()
         DrawTrace()
     End Sub
@@ -462,7 +462,7 @@ Public Class DSOXMLReader
     End Sub
 
     Private Sub cmdTriggerFind_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdTriggerFind.Click
-        StartPoint.Value = moCapturedData.triggerIndex
+        StartPoint.Value = Math.Min(moCapturedData.triggerIndex, StartPoint.Maximum)
         DrawGrid()
         DrawTrace()
 

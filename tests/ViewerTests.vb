@@ -93,6 +93,11 @@ Public Class ViewerTests
             f.cmdFindMax.PerformClick()
             Assert.Equal(12, f.StartPoint.Value)
         End Using
+        ' A maximum at the last sample stops at the slider's end, one sample before it.
+        Using f As DSOXMLReader = Open(CaptureWith("<Seq>15</Seq><Val>0</Val>", "<Seq>15</Seq><Val>0.009</Val>"))
+            f.cmdFindMax.PerformClick()
+            Assert.Equal(14, f.StartPoint.Value)
+        End Using
     End Sub
 
     <Fact>
