@@ -207,9 +207,9 @@ Public Class DSOXMLReader
     End Sub
 
     ''' <summary>
-    ''' Reads the leading digits and dots as the number and the rest as the unit. A unit not listed
-    ''' gives 0. An empty or non-numeric string makes CDbl throw, so a message is shown and 0 is
-    ''' returned.
+    ''' Reads a leading minus sign, digits and dots as the number and the rest as the unit. A unit
+    ''' not listed gives 0. An empty or non-numeric string makes CDbl throw, so a message is shown
+    ''' and 0 is returned.
     ''' </summary>
     Private Function GetTriggerIn_mV(ByVal strTrigger As String) As Double
         Dim number As String = String.Empty
@@ -226,7 +226,7 @@ Public Class DSOXMLReader
         Try
             For i = 0 To Len(strTrigger) - 1
                 digit = strTrigger.Substring(i, 1)
-                If IsNumeric(digit) OrElse digit = "." Then
+                If IsNumeric(digit) OrElse digit = "." OrElse (i = 0 AndAlso digit = "-") Then
                     number &= digit
                 Else
                     Exit For

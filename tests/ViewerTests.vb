@@ -153,6 +153,7 @@ Public Class ViewerTests
     <Theory>
     <InlineData("2mV", 50)>
     <InlineData("500uV", 200)>
+    <InlineData("-1mV", 350)>
     Public Sub TriggerLineSitsAtItsLevel(ByVal level As String, ByVal row As Integer)
         Using f As DSOXMLReader = Open(CaptureWith("0.002V", level))
             Dim screen As Bitmap = Grab(f.Screen)
