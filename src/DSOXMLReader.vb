@@ -129,11 +129,11 @@ Public Class DSOXMLReader
                     Case 2
                         scale_tiny *= 1
                     Case 3
-                        scale_tiny /= 100
+                        scale_tiny /= 10
                     Case 4
-                        scale_tiny /= 1000
+                        scale_tiny /= 100
                     Case 5
-                        scale_tiny /= 10000
+                        scale_tiny /= 1000
                 End Select
 
                 ' The knob value divides the scale, so turning it up compresses the trace. A knob
@@ -334,7 +334,9 @@ Public Class DSOXMLReader
                         Case 0 : yscale_unit = " mV Div"
                         Case 1 : yscale_unit = "0 mV Div"
                         Case 2 : yscale_unit = "00 mV Div"
-                        Case 3, 4, 5 : yscale_unit = " V Div"
+                        Case 3 : yscale_unit = " V Div"
+                        Case 4 : yscale_unit = "0 V Div"
+                        Case 5 : yscale_unit = "00 V Div"
                     End Select
                 End If
                 If Not (xScale.SelectedItem Is Nothing) Then

@@ -77,6 +77,14 @@ Public Class ViewerTests
             Raise(f.yScaleKnob, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 100, 50, 0))
             Assert.Equal("4 V Div", f.vScale.Text)
             Assert.Equal("4 V Div", f.txtYScaleKnobValue.Text)
+            f.yScale.SelectedIndex = 4
+            Assert.Equal("40 V Div", f.vScale.Text)
+        End Using
+        ' One sample a millisecond at 1 mS Div is one 100-pixel division a sample: samples 0 to 2
+        ' (1 mV) lie on row 150 from x = 0 to 200.
+        Using f As DSOXMLReader = Open(CaptureWith("<timeRange>0.000016<", "<timeRange>0.016<"))
+            f.xScale.SelectedIndex = 3
+            Assert.Equal(Lime, Grab(f.Screen).GetPixel(150, 150).ToArgb())
         End Using
     End Sub
 
