@@ -73,6 +73,8 @@ Public Class RenderEngine
         ' Draws one bar per pixel column, reading the bin at column times bins per pixel. With
         ' 512 bins over 256 columns, every second bin is read.
         For y As Integer = 0 To MaxX - 1
+            ' A flat spectrum, such as that of silence, has no range to scale, so no bars are drawn.
+            If RangeY = 0.0 Then Exit For
             Dim data As Double = FFTResults((CInt(Math.Truncate(FFTResults.Length / MaxX * y))))
             Dim val As Integer
 

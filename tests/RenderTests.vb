@@ -18,6 +18,14 @@ Public Class RenderTests
         Assert.Equal(10, Array.IndexOf(result.Magnitude, result.Magnitude.Max()))
         Assert.Equal(10, Array.IndexOf(result.Decibel, result.Decibel.Max()))
         Assert.Equal(512, FFT.Transform(Sine(1026, 10)).Magnitude.Length)
+        ' Silence gives zero magnitudes and decibels of minus infinity: no range, so no bars.
+        Dim silence As FFT.FFTResults = FFT.Transform(New Double(15) {})
+        Using pb As New PictureBox With {.Width = 100, .Height = 40}
+            RenderEngine.RenderFrequencyDomain(pb, 1000, silence.Decibel, Color.Lime)
+            Assert.Equal(0, CountColour(CType(pb.Image, Bitmap), Color.Lime))
+            RenderEngine.RenderFrequencyDomain(pb, 1000, silence.Magnitude, Color.Lime)
+            Assert.Equal(0, CountColour(CType(pb.Image, Bitmap), Color.Lime))
+        End Using
     End Sub
 
     <Fact>
