@@ -128,7 +128,7 @@ Public Class RenderEngine
 
         For X As Integer = 0 To MaxX - 1
 
-            Dim Y As Integer = (CInt(Math.Truncate(MidY + RawSampleData(CInt(RawSampleData.Length / MaxX * X)) * ScaleY)))
+            Dim Y As Integer = (CInt(Math.Truncate(MidY + RawSampleData(CInt(Math.Truncate(RawSampleData.Length / MaxX * X))) * ScaleY)))
 
             ' The first column only sets the start point. Each later column draws a segment
             ' from the previous one.

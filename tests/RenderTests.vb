@@ -40,6 +40,10 @@ Public Class RenderTests
             Dim bm As Bitmap = CType(pb.Image, Bitmap)
             Assert.Equal(Color.Green.ToArgb(), bm.GetPixel(50, 30).ToArgb())
             Assert.Equal(0, bm.GetPixel(50, 20).ToArgb())
+            ' Fewer samples than columns: the last column reads the last sample.
+            ReDim Preserve samples(49)
+            Call New RenderEngine().RenderTimeDomain(pb, samples)
+            Assert.Equal(Color.Green.ToArgb(), CType(pb.Image, Bitmap).GetPixel(99, 30).ToArgb())
         End Using
     End Sub
 
