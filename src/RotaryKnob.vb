@@ -86,9 +86,14 @@ Public Class RotaryKnob
 
     End Sub
     Protected Overrides Sub OnPaint(ByVal e As System.Windows.Forms.PaintEventArgs)
-        Me.knob = New Bitmap(ImageList1.Images.Item("Knob"))
+        ' Each read of an ImageList image is a new copy, and the timer repaints many times a second,
+        ' so this paint's copies and the last paint's knob are released.
+        If Me.knob IsNot Nothing Then Me.knob.Dispose()
+        Using knobImage As Image = ImageList1.Images.Item("Knob"), backImage As Image = ImageList1.Images.Item("Back"), back As New Bitmap(backImage)
+            Me.knob = New Bitmap(knobImage)
 
-        e.Graphics.DrawImage(New Bitmap(ImageList1.Images.Item("Back")), 0, 0)
+            e.Graphics.DrawImage(back, 0, 0)
+        End Using
         e.Graphics.ResetTransform()
         ' Rotates about (50, 50), the centre of the 100 by 100 designer size, and the knob is
         ' drawn centred on that point.
