@@ -562,9 +562,15 @@ Public Class DSOXMLReader
             Application.DoEvents()
             ' If the clipboard holds no bitmap, GetData returns Nothing and the Bitmap constructor
             ' throws, which ends in the message box.
-            image_data = New Drawing.Bitmap(CType(object_data.GetData(DataFormats.Bitmap), Drawing.Bitmap))
+            Using clipboard_image As Drawing.Bitmap = CType(object_data.GetData(DataFormats.Bitmap), Drawing.Bitmap)
+                image_data = New Drawing.Bitmap(clipboard_image)
+            End Using
             Application.DoEvents()
-            image_data.Save("C:\Carputer\DSO Quad\Development\Export File Reader\DSONanoQuadExportFileReader\bin\Debug\Data Sample\Test.bmp", Drawing.Imaging.ImageFormat.Bmp)
+            ' Each image goes into Data Sample beside the program, named by the time it was saved.
+            Dim folder As String = Path.Combine(Application.StartupPath, "Data Sample")
+            Directory.CreateDirectory(folder)
+            image_data.Save(Path.Combine(folder, "Test " & Now.ToString("yyyyMMdd HHmmss") & ".bmp"), Drawing.Imaging.ImageFormat.Bmp)
+            image_data.Dispose()
         Catch ex As Exception
             MsgBox(ex.Message())
         End Try
