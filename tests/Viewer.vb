@@ -10,7 +10,8 @@ Module Viewer
     Public ReadOnly Capture As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "data", "capture.xml")
 
     Function Open(Optional ByVal capturePath As String = Nothing) As DSOXMLReader
-        Dim f As New DSOXMLReader()
+        ' At the screen's corner: windows placed one below another leave the screen after a dozen.
+        Dim f As New DSOXMLReader() With {.StartPosition = FormStartPosition.Manual}
         f.Show()
         Application.DoEvents()
         If capturePath IsNot Nothing Then Choose(f.ofdData, capturePath)

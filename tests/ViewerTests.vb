@@ -14,6 +14,7 @@ Public Class ViewerTests
         Dim flags As BindingFlags = BindingFlags.Instance Or BindingFlags.NonPublic
         app.GetType().GetMethod("OnCreateMainForm", flags).Invoke(app, Nothing)
         Using f As DSOXMLReader = CType(app.GetType().GetProperty("MainForm", flags Or BindingFlags.Public).GetValue(app), DSOXMLReader)
+            f.StartPosition = FormStartPosition.Manual
             f.Show()
             Assert.Equal("DSO XML Data Reader", f.Text)
             Assert.Equal(2, f.TabControl1.TabPages.Count)
