@@ -73,12 +73,13 @@ Public Class ConfigLoader
     Public Function SaveXMLFile(ByVal strFilename As String, ByVal Settings As ConfigData) As Boolean
         Dim objXMLDoc As New XmlDocument
         Dim Result As Boolean = True
+        Dim myXmlTextWriter As XmlTextWriter = Nothing
 
         Try
 
             ' Creates or overwrites the file, writing Document > Settings > one element per
             ' field.
-            Dim myXmlTextWriter As XmlTextWriter = New XmlTextWriter(strFilename, System.Text.Encoding.UTF8)
+            myXmlTextWriter = New XmlTextWriter(strFilename, System.Text.Encoding.UTF8)
 
             myXmlTextWriter.WriteStartDocument()
             myXmlTextWriter.WriteComment("DSO Nano XML Data Reader Config File")
@@ -123,6 +124,8 @@ Public Class ConfigLoader
             myXmlTextWriter.Close()
         Catch ex As Exception
             Result = False
+            ' A write that failed part way still releases the file.
+            If myXmlTextWriter IsNot Nothing Then myXmlTextWriter.Close()
         End Try
 
         Return Result

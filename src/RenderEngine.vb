@@ -105,9 +105,14 @@ Public Class RenderEngine
         G.DrawString("Min: " & MinFrequency.ToString(".#") & " Hz (±" & FrequencyStep.ToString(".#") & ") = " & MinFFTVal.ToString(".###"), Scale, brush, 1, 1)
         G.DrawString("Max: " & MaxFrequency.ToString(".#") & " Hz (±" & FrequencyStep.ToString(".#") & ") = " & MaxFFTVal.ToString(".###"), Scale, brush, 1, 18)
 
-        ' The picture box keeps the bitmap, so only the Graphics is disposed here.
+        ' The picture box keeps the new bitmap; its old one, the Graphics and the drawing tools are
+        ' disposed here.
+        If pictureBox.Image IsNot Nothing Then pictureBox.Image.Dispose()
         pictureBox.Image = BM
         G.Dispose()
+        brush.Dispose()
+        myPen.Dispose()
+        Scale.Dispose()
 
     End Sub
 
@@ -142,8 +147,10 @@ Public Class RenderEngine
                 lastY = Y
             End If
         Next X
+        If pictureBox.Image IsNot Nothing Then pictureBox.Image.Dispose()
         pictureBox.Image = BM
         G.Dispose()
+        myPen.Dispose()
     End Sub
 
 End Class

@@ -51,6 +51,9 @@ Public Class VerticalLabel
 
         ' Draw labeltext vertically centered
         e.Graphics.DrawString(Me.labelText, Me.Font, textBrush, (cH - ss.Width) / 2, 0)
+        myPen.Dispose()
+        myBrush.Dispose()
+        textBrush.Dispose()
 
     End Sub
     ''' <summary>
