@@ -87,11 +87,11 @@ Public Class RotaryKnob
     End Sub
     Protected Overrides Sub OnPaint(ByVal e As System.Windows.Forms.PaintEventArgs)
         ' Each read of an ImageList image is a new copy, and the timer repaints many times a second,
-        ' so this paint's copies and the last paint's knob are released.
+        ' so the copies are used as they are and released: the back now, the knob at the next paint.
         If Me.knob IsNot Nothing Then Me.knob.Dispose()
-        Using knobImage As Image = ImageList1.Images.Item("Knob"), backImage As Image = ImageList1.Images.Item("Back"), back As New Bitmap(backImage)
-            Me.knob = New Bitmap(knobImage)
+        Me.knob = ImageList1.Images.Item("Knob")
 
+        Using back As Image = ImageList1.Images.Item("Back")
             e.Graphics.DrawImage(back, 0, 0)
         End Using
         e.Graphics.ResetTransform()
