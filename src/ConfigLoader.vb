@@ -71,7 +71,6 @@ Public Class ConfigLoader
     ''' Save a whole lot of settings to an XML file
     ''' </summary>
     Public Function SaveXMLFile(ByVal strFilename As String, ByVal Settings As ConfigData) As Boolean
-        Dim objXMLDoc As New XmlDocument
         Dim Result As Boolean = True
         Dim myXmlTextWriter As XmlTextWriter = Nothing
 

@@ -279,7 +279,6 @@ Public Class DSOXMLReader
                 For i = 0 To moCapturedData.sampleCount - 1
                     buffer(i) = dp.Value(i).Val
                 Next
-                Dim decomb() As Double = Transform(buffer).Decibel
                 ' sampleCount / timeRange is the sample rate that sets the spectrum's frequency
                 ' axis.
                 RenderFrequencyDomain(FFTDisplayDecibel, moCapturedData.sampleCount / moCapturedData.timeRange, Transform(buffer).Decibel, thiscolor)
@@ -482,7 +481,7 @@ Public Class DSOXMLReader
     End Sub
 
     Private Sub OpenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenToolStripMenuItem.Click
-        Dim results As DialogResult = ofdData.ShowDialog()
+        ofdData.ShowDialog()
 
     End Sub
 
@@ -521,12 +520,12 @@ Public Class DSOXMLReader
     End Sub
 
     Private Sub OpenToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenToolStripMenuItem1.Click
-        Dim results As DialogResult = ofdConfig.ShowDialog()
+        ofdConfig.ShowDialog()
 
     End Sub
 
     Private Sub SaveToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveToolStripMenuItem.Click
-        Dim results As DialogResult = sfdConfig.ShowDialog()
+        sfdConfig.ShowDialog()
 
     End Sub
 
