@@ -357,7 +357,7 @@ Public Class DSOXMLReader
             End Try
     End Sub
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub DSOXMLReader_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         xScale.SelectedIndex = 0
         yScale.SelectedIndex = 0
         DrawGrid()
@@ -529,7 +529,7 @@ Public Class DSOXMLReader
 
     End Sub
 
-    Private Sub sfcConfig_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles sfdConfig.FileOk
+    Private Sub sfdConfig_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles sfdConfig.FileOk
 
         Try
             Using cl As New ConfigLoader

@@ -82,9 +82,6 @@ Public Class RotaryKnob
 
         End Set
     End Property
-    Private Sub UserControl1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-
-    End Sub
     Protected Overrides Sub OnPaint(ByVal e As System.Windows.Forms.PaintEventArgs)
         ' Each read of an ImageList image is a new copy, and the timer repaints many times a second,
         ' so the copies are used as they are and released: the back now, the knob at the next paint.
@@ -121,7 +118,7 @@ Public Class RotaryKnob
                     True)
         Me.UpdateStyles()
     End Sub
-    Private Sub UserControl11_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
+    Private Sub RotaryKnob_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
         Dim h As Integer = Me.Width / 2
         Dim k As Integer = Me.Height / 2
         ' Further presses are ignored while a drag runs, so the start point stays fixed.
@@ -135,7 +132,7 @@ Public Class RotaryKnob
         End If
         If melocked = True Then knob1ismoving = False
     End Sub
-    Private Sub UserControl11_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
+    Private Sub RotaryKnob_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
 
         Dim h As Integer
         Dim k As Integer
@@ -168,7 +165,7 @@ Public Class RotaryKnob
         End If
     End Sub
 
-    Private Sub UserControl11_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp
+    Private Sub RotaryKnob_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp
 
         knob1ismoving = False
 

@@ -59,7 +59,7 @@ Public Class VerticalLabel
     ''' <summary>
     ''' Drawing depends on the height, so every resize repaints.
     ''' </summary>
-    Private Sub VTextBox_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Resize
+    Private Sub VerticalLabel_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Resize
         Me.Invalidate()
 
     End Sub
