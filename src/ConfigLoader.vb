@@ -32,7 +32,7 @@ Public Class ConfigLoader
     Public Function LoadXMLFile(ByVal strFilename As String) As ConfigData
         Dim objXMLDoc As New XmlDocument
         Dim ReturnValue As ConfigData
-        Dim SampleElements As XmlNodeList
+        Dim SettingsElements As XmlNodeList
 
         ' With no resolver, loading does not fetch external DTDs or entities that the file
         ' refers to.
@@ -46,14 +46,14 @@ Public Class ConfigLoader
             ' Only the first Settings element is read. A missing element or child leaves a
             ' null that throws when used, and non-numeric text makes CInt throw. Both end in
             ' the catch below.
-            SampleElements = objXMLDoc.GetElementsByTagName(Name:="Settings")
-            ReturnValue.Filename = SampleElements(0).Item("Filename").InnerText
-            ReturnValue.Offset = CInt(SampleElements(0).Item("Offset").InnerText)
-            ReturnValue.Position = CInt(SampleElements(0).Item("Position").InnerText)
-            ReturnValue.TimeRangeIndex = CInt(SampleElements(0).Item("TimeRangeIndex").InnerText)
-            ReturnValue.TimeMultiplier = CInt(SampleElements(0).Item("TimeMultiplier").InnerText)
-            ReturnValue.InputRangeIndex = CInt(SampleElements(0).Item("InputRangeIndex").InnerText)
-            ReturnValue.InputRangeMultiplier = CInt(SampleElements(0).Item("InputRangeMultiplier").InnerText)
+            SettingsElements = objXMLDoc.GetElementsByTagName(Name:="Settings")
+            ReturnValue.Filename = SettingsElements(0).Item("Filename").InnerText
+            ReturnValue.Offset = CInt(SettingsElements(0).Item("Offset").InnerText)
+            ReturnValue.Position = CInt(SettingsElements(0).Item("Position").InnerText)
+            ReturnValue.TimeRangeIndex = CInt(SettingsElements(0).Item("TimeRangeIndex").InnerText)
+            ReturnValue.TimeMultiplier = CInt(SettingsElements(0).Item("TimeMultiplier").InnerText)
+            ReturnValue.InputRangeIndex = CInt(SettingsElements(0).Item("InputRangeIndex").InnerText)
+            ReturnValue.InputRangeMultiplier = CInt(SettingsElements(0).Item("InputRangeMultiplier").InnerText)
 
             ReturnValue.ValidData = True
 

@@ -87,7 +87,7 @@ Public Class DSOXMLReader
         Dim StepX As Double
         Dim EndX As Double
         Dim EndY As Integer
-        Dim scale_mili, scale_tiny As Double
+        Dim scale_mili, scale_micro As Double
         Dim thiscolor As Drawing.Color
         Dim color_index As Integer
         Dim dp As Points
@@ -99,7 +99,7 @@ Public Class DSOXMLReader
 
                 StepX = moCapturedData.timeRange / moCapturedData.sampleCount
 
-                scale_tiny = 1000000.0
+                scale_micro = 1000000.0
                 scale_mili = 1000.0
 
                 color_index = 0
@@ -123,22 +123,22 @@ Public Class DSOXMLReader
 
                 Select Case xScale.SelectedIndex
                     Case 0
-                        scale_tiny *= 100
+                        scale_micro *= 100
                     Case 1
-                        scale_tiny *= 10
+                        scale_micro *= 10
                     Case 2
-                        scale_tiny *= 1
+                        scale_micro *= 1
                     Case 3
-                        scale_tiny /= 10
+                        scale_micro /= 10
                     Case 4
-                        scale_tiny /= 100
+                        scale_micro /= 100
                     Case 5
-                        scale_tiny /= 1000
+                        scale_micro /= 1000
                 End Select
 
                 ' The knob value divides the scale, so turning it up compresses the trace. A knob
                 ' value of zero would make the scale infinite.
-                scale_tiny /= xScaleKnob.value
+                scale_micro /= xScaleKnob.value
                 scale_mili /= yScaleKnob.value
                 Using g As Drawing.Graphics = Screen.CreateGraphics
 
@@ -176,10 +176,10 @@ Public Class DSOXMLReader
                                     EndY = 500 - (CInt(dp.Value(i).Val * scale_mili) + Offset.Value)
                                     g.DrawLine(trace, CInt(StartX), StartY, CInt(EndX), EndY)
 
-                                    ' x advances by scale_tiny * StepX pixels per sample. With
+                                    ' x advances by scale_micro * StepX pixels per sample. With
                                     ' xScale index 2, knob 1 and StepX 1E-6: 1E6 * 1E-6 = 1 pixel
                                     ' per sample.
-                                    StartX = EndX : StartY = EndY : EndX += ((scale_tiny * StepX))
+                                    StartX = EndX : StartY = EndY : EndX += ((scale_micro * StepX))
                                 End If
                             Next i
                         End Using
@@ -187,12 +187,12 @@ Public Class DSOXMLReader
 
                     Next
 
-                    Using redpen As New Drawing.Pen(Drawing.Brushes.LightGoldenrodYellow, 1)
+                    Using triggerPen As New Drawing.Pen(Drawing.Brushes.LightGoldenrodYellow, 1)
                         ' The trigger text is converted to millivolts and then to volts, so it
                         ' uses the same vertical scale as the samples.
                         Dim trigger_in_volts As Double = GetTriggerIn_mV(moCapturedData.triggerLevel) / 1000
                         EndY = 500 - ((trigger_in_volts * scale_mili) + Offset.Value)
-                        g.DrawLine(redpen, 0, EndY, 1000, EndY)
+                        g.DrawLine(triggerPen, 0, EndY, 1000, EndY)
                     End Using
                 End Using
                 txtTimeIndex.Text = (StartPoint.Value * StepX).ToString

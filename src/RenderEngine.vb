@@ -23,7 +23,7 @@ Public Class RenderEngine
 
         Dim brush As SolidBrush = New SolidBrush(Color.FromArgb(128, 255, 255, 255))
         Dim myPen As System.Drawing.Pen = New System.Drawing.Pen(Color.Aqua)
-        Dim Scale As System.Drawing.Font = New System.Drawing.Font("Arial", 12)
+        Dim ScaleFont As System.Drawing.Font = New System.Drawing.Font("Arial", 12)
 
         Dim MaxX, MaxY As Integer
         MaxX = BM.Width
@@ -72,10 +72,10 @@ Public Class RenderEngine
 
         ' Draws one bar per pixel column, reading the bin at column times bins per pixel. With
         ' 512 bins over 256 columns, every second bin is read.
-        For y As Integer = 0 To MaxX - 1
+        For x As Integer = 0 To MaxX - 1
             ' A flat spectrum, such as that of silence, has no range to scale, so no bars are drawn.
             If RangeY = 0.0 Then Exit For
-            Dim data As Double = FFTResults((CInt(Math.Truncate(FFTResults.Length / MaxX * y))))
+            Dim data As Double = FFTResults((CInt(Math.Truncate(FFTResults.Length / MaxX * x))))
             Dim val As Integer
 
             If data = Double.PositiveInfinity OrElse data = Double.NegativeInfinity OrElse data = Double.MaxValue OrElse data = Double.MinValue Then
@@ -97,13 +97,13 @@ Public Class RenderEngine
                 val = MaxY
             End If
             myPen.Color = Pencolour
-            G.DrawLine(myPen, y, MaxY, y, val)
+            G.DrawLine(myPen, x, MaxY, x, val)
 
-        Next y
+        Next x
 
         ' Add the scale
-        G.DrawString("Min: " & MinFrequency.ToString(".#") & " Hz (±" & FrequencyStep.ToString(".#") & ") = " & MinFFTVal.ToString(".###"), Scale, brush, 1, 1)
-        G.DrawString("Max: " & MaxFrequency.ToString(".#") & " Hz (±" & FrequencyStep.ToString(".#") & ") = " & MaxFFTVal.ToString(".###"), Scale, brush, 1, 18)
+        G.DrawString("Min: " & MinFrequency.ToString(".#") & " Hz (±" & FrequencyStep.ToString(".#") & ") = " & MinFFTVal.ToString(".###"), ScaleFont, brush, 1, 1)
+        G.DrawString("Max: " & MaxFrequency.ToString(".#") & " Hz (±" & FrequencyStep.ToString(".#") & ") = " & MaxFFTVal.ToString(".###"), ScaleFont, brush, 1, 18)
 
         ' The picture box keeps the new bitmap; its old one, the Graphics and the drawing tools are
         ' disposed here.
@@ -112,7 +112,7 @@ Public Class RenderEngine
         G.Dispose()
         brush.Dispose()
         myPen.Dispose()
-        Scale.Dispose()
+        ScaleFont.Dispose()
 
     End Sub
 

@@ -7,7 +7,7 @@ Public Class RotaryKnob
     Private minangle As Integer
     Dim locked As Boolean = False
     Dim melocked As Boolean = False
-    Private knob1ismoving As Boolean = False
+    Private knobismoving As Boolean = False
     Private mouseangle As Integer
     Private curmouseangle As Integer
     Private knobstartangle As Integer
@@ -122,15 +122,15 @@ Public Class RotaryKnob
         Dim h As Integer = Me.Width / 2
         Dim k As Integer = Me.Height / 2
         ' Further presses are ignored while a drag runs, so the start point stays fixed.
-        If knob1ismoving = False Then
+        If knobismoving = False Then
             knobstartangle = cur_ang
             ' Pointer angle in degrees, shifted by 180 into 0 to 360; moves add its change to
             ' knobstartangle instead of jumping to the pointer.
             mouseangle = Math.Atan2(e.Y - k, e.X - h) * (180 / Math.PI) + 180
-            knob1ismoving = True
+            knobismoving = True
 
         End If
-        If melocked = True Then knob1ismoving = False
+        If melocked = True Then knobismoving = False
     End Sub
     Private Sub RotaryKnob_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
 
@@ -141,7 +141,7 @@ Public Class RotaryKnob
 
 
 
-        If knob1ismoving = True Then
+        If knobismoving = True Then
 
 
             h = Me.Width / 2
@@ -167,7 +167,7 @@ Public Class RotaryKnob
 
     Private Sub RotaryKnob_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp
 
-        knob1ismoving = False
+        knobismoving = False
 
     End Sub
 
