@@ -22,16 +22,16 @@ Public Class DSOXMLReader
     Private Sub DisplayProfileData()
 
         Try
-            txtTriggerMode.Text = moCapturedData.triggerMode.ToString
-            txtTriggerKind.Text = moCapturedData.triggerKind.ToString
-            txtTriggerLevel.Text = moCapturedData.triggerLevel.ToString
-            txtTriggerSensitivity.Text = moCapturedData.triggerSensitivity.ToString
-            txtAttenuation.Text = moCapturedData.attenuation.ToString
-            txtVoltDiv.Text = moCapturedData.voltageDiv.ToString
-            txtTimeDiv.Text = moCapturedData.timeDiv.ToString
-            txtSampleDiv.Text = moCapturedData.sampleDiv.ToString
-            txtFirmware.Text = moCapturedData.firmware.ToString
-            txtFileNumber.Text = moCapturedData.fileNumber.ToString
+            txtTriggerMode.Text = moCapturedData.triggerMode
+            txtTriggerKind.Text = moCapturedData.triggerKind
+            txtTriggerLevel.Text = moCapturedData.triggerLevel
+            txtTriggerSensitivity.Text = moCapturedData.triggerSensitivity
+            txtAttenuation.Text = moCapturedData.attenuation
+            txtVoltDiv.Text = moCapturedData.voltageDiv
+            txtTimeDiv.Text = moCapturedData.timeDiv
+            txtSampleDiv.Text = moCapturedData.sampleDiv
+            txtFirmware.Text = moCapturedData.firmware
+            txtFileNumber.Text = moCapturedData.fileNumber
             txtTriggerIndex.Text = moCapturedData.triggerIndex.ToString
             txtSampleCount.Text = moCapturedData.sampleCount.ToString
             txtTimeRange.Text = moCapturedData.timeRange.ToString
@@ -179,7 +179,7 @@ Public Class DSOXMLReader
                                     ' x advances by scale_micro * StepX pixels per sample. With
                                     ' xScale index 2, knob 1 and StepX 1E-6: 1E6 * 1E-6 = 1 pixel
                                     ' per sample.
-                                    StartX = EndX : StartY = EndY : EndX += ((scale_micro * StepX))
+                                    StartX = EndX : StartY = EndY : EndX += scale_micro * StepX
                                 End If
                             Next i
                         End Using

@@ -42,7 +42,7 @@ Public Class FFT
         ' Calc the FFT....
         ' nu is log2 of the sample count rounded down, and n the largest power of two that
         ' fits, so 4096 samples give nu = 12 and n = 4096.
-        nu = CInt(Math.Truncate(Math.Log(CDbl(x.Length)) / Math.Log(2.0)))
+        nu = CInt(Math.Truncate(Math.Log(x.Length) / Math.Log(2.0)))
         n = 1 << nu
 
         Dim xReal(n - 1) As Double

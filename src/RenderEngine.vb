@@ -75,7 +75,7 @@ Public Class RenderEngine
         For x As Integer = 0 To MaxX - 1
             ' A flat spectrum, such as that of silence, has no range to scale, so no bars are drawn.
             If RangeY = 0.0 Then Exit For
-            Dim data As Double = FFTResults((CInt(Math.Truncate(FFTResults.Length / MaxX * x))))
+            Dim data As Double = FFTResults(CInt(Math.Truncate(FFTResults.Length / MaxX * x)))
             Dim val As Integer
 
             If data = Double.PositiveInfinity OrElse data = Double.NegativeInfinity OrElse data = Double.MaxValue OrElse data = Double.MinValue Then
@@ -133,7 +133,7 @@ Public Class RenderEngine
 
         For X As Integer = 0 To MaxX - 1
 
-            Dim Y As Integer = (CInt(Math.Truncate(MidY + RawSampleData(CInt(Math.Truncate(RawSampleData.Length / MaxX * X))) * ScaleY)))
+            Dim Y As Integer = CInt(Math.Truncate(MidY + RawSampleData(CInt(Math.Truncate(RawSampleData.Length / MaxX * X))) * ScaleY))
 
             ' The first column only sets the start point. Each later column draws a segment
             ' from the previous one.

@@ -1,6 +1,3 @@
-Imports System.Windows.Forms.VisualStyles.VisualStyleElement
-Imports System.Runtime.InteropServices
-
 Public Class RotaryKnob
     Private angle As Integer
     Private maxangle As Integer
@@ -27,12 +24,12 @@ Public Class RotaryKnob
     Public Property value() As Integer
         Get
             ' Converts the angle to a step by rounding down, e.g. 75 gives 2 and -45 gives -2.
-            Return Math.Floor(Angle / 30)
+            Return Math.Floor(angle / 30)
         End Get
         Set(ByVal value As Integer)
             ' Stores value * 30, e.g. 3 becomes 90; limits are applied only by cur_ang, dragging
             ' and the wheel.
-            Angle = value * 30
+            angle = value * 30
             Invalidate()
         End Set
     End Property
@@ -160,7 +157,7 @@ Public Class RotaryKnob
             End If
             ' Clamps first, then snaps down to a 30-degree step, e.g. 50 becomes 30.
             angle = Math.Floor(angle / 30) * 30
-            RaiseEvent ValueChanged(Math.Floor(Angle / 30))
+            RaiseEvent ValueChanged(Math.Floor(angle / 30))
 
         End If
     End Sub
@@ -188,7 +185,7 @@ Public Class RotaryKnob
         End If
         angle = Math.Floor(angle / 30) * 30
         Me.Invalidate()
-        RaiseEvent ValueChanged(Math.Floor(Angle / 30))
+        RaiseEvent ValueChanged(Math.Floor(angle / 30))
     End Sub
 
 End Class
