@@ -315,11 +315,9 @@ Public Class DSOXMLReader
                         Next
                     End Using
 
-                    Using StatPen As New Drawing.Pen(Drawing.Brushes.Red, 1)
-                        For y = 100 To 900 Step 100
-                            ' Zero volts falls on row 500 - Offset, matching the trace formula.
-                            g.DrawLine(StatPen, 0, 500 - Offset.Value, 1000, 500 - Offset.Value)
-                        Next
+                    Using ZeroPen As New Drawing.Pen(Drawing.Brushes.Red, 1)
+                        ' Zero volts falls on row 500 - Offset, matching the trace formula.
+                        g.DrawLine(ZeroPen, 0, 500 - Offset.Value, 1000, 500 - Offset.Value)
                     End Using
                 End Using
 
