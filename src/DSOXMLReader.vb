@@ -279,10 +279,11 @@ Public Class DSOXMLReader
                 For i = 0 To moCapturedData.sampleCount - 1
                     buffer(i) = dp.Value(i).Val
                 Next
+                Dim spectrum As FFTResults = Transform(buffer)
                 ' sampleCount / timeRange is the sample rate that sets the spectrum's frequency
                 ' axis.
-                RenderFrequencyDomain(FFTDisplayDecibel, moCapturedData.sampleCount / moCapturedData.timeRange, Transform(buffer).Decibel, thiscolor)
-                RenderFrequencyDomain(FFTDisplayMagnitude, moCapturedData.sampleCount / moCapturedData.timeRange, Transform(buffer).Magnitude, thiscolor)
+                RenderFrequencyDomain(FFTDisplayDecibel, moCapturedData.sampleCount / moCapturedData.timeRange, spectrum.Decibel, thiscolor)
+                RenderFrequencyDomain(FFTDisplayMagnitude, moCapturedData.sampleCount / moCapturedData.timeRange, spectrum.Magnitude, thiscolor)
 
                 color_index += 1
 
